@@ -29,6 +29,9 @@ Public Class Form1
 
         Dim strHolder As String
 
+        ' Editing the text can clear the selection; that is no pick, so the last one stays.
+        If cboDropDown.SelectedItem Is Nothing Then Exit Sub
+
         ' This list holds only the latest pick.
         lstFromDropDownComboBox.Items.Clear()
 
@@ -44,6 +47,8 @@ Public Class Form1
 
 
         Dim strHolder As String
+
+        If cboSimple.SelectedItem Is Nothing Then Exit Sub
 
         lstFromSimpleComboBox.Items.Clear()
 

@@ -42,6 +42,10 @@ Public Class Form1Tests
                 combo.SelectedIndex = X
                 combo.SelectedIndex = X + 3
                 Dim pick = combo.Items(X + 3).ToString
+                If combo.DropDownStyle <> ComboBoxStyle.DropDownList Then
+                    ' Editing the text clears the selection; the last pick stays shown.
+                    combo.SelectedIndex = -1
+                End If
                 Assert.Equal({pick}, list.Items.Cast(Of String)())
                 Assert.Equal(pick, label5.Text)
             Next
